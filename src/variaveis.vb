@@ -1,0 +1,15 @@
+''' <summary>
+''' One shared copy for all forms; strings start Nothing, integers zero.
+''' </summary>
+Module variaveis
+    Public sql As String
+    Public sql2 As String
+    Public q1 As String
+    Public q2 As String
+    Public nome As String
+    Public tip As Integer
+    Public per As Integer
+    Public q4 As Integer
+    Public coluna As Integer
+    Public nomecolu As Integer
+End Module
