@@ -15,7 +15,7 @@ Public Class login
         If RadioButton1.Checked = False And RadioButton2.Checked = False Then
             MsgBox("Escolha um tipo.")
         Else
-            conexao.ConnectionString = "Database=sistema_etec;Data Source=localhost;User Id=root;Password=your_password"
+            conexao.ConnectionString = "Database=sistema_dalralio;Data Source=localhost;User Id=root;Password=YOUR_PASSWORD"
             Dim encontrado As Boolean = False
 
             If RadioButton1.Checked = True Then 'PROFESSOR---------------------
@@ -25,14 +25,14 @@ Public Class login
                     Try
                         comando.CommandText = sql
                         comando.Parameters.Clear()
-                        comando.Parameters.AddWithValue("@rg", TextBox1.Text)
+                        comando.Parameters.AddWithValue("@rg", TextBox3.Text)
                         comando.Connection = conexao
                         adaptador.SelectCommand = comando
                         adaptador.Fill(tabela)
                         dr = comando.ExecuteReader
                         If dr.HasRows Then
                             Do While dr.Read
-                                If dr.Item("rg_professor") = TextBox1.Text Then
+                                If dr.Item("rg_professor") = TextBox3.Text Then
                                     encontrado = True
 
                                     q1 = CType(dr.Item("nome"), String)
@@ -52,7 +52,7 @@ Public Class login
                     conexao.Close()
                 End Try
 
-                If encontrado And TextBox2.Text = q1 And TextBox3.Text = q2 Then
+                If encontrado And TextBox2.Text = q1 And TextBox1.Text = q2 Then
                     tip = 2
                     per = 1
              
@@ -74,14 +74,14 @@ Public Class login
                     Try
                         comando.CommandText = sql
                         comando.Parameters.Clear()
-                        comando.Parameters.AddWithValue("@rg", TextBox1.Text)
+                        comando.Parameters.AddWithValue("@rg", TextBox3.Text)
                         comando.Connection = conexao
                         adaptador.SelectCommand = comando
                         adaptador.Fill(tabela)
                         dr = comando.ExecuteReader
                         If dr.HasRows Then
                             Do While dr.Read
-                                If dr.Item("rg_gerenciador") = TextBox1.Text Then
+                                If dr.Item("rg_gerenciador") = TextBox3.Text Then
                                     encontrado = True
 
 
@@ -101,7 +101,7 @@ Public Class login
                     MessageBox.Show(ex.Message())
                     conexao.Close()
                 End Try
-                If encontrado And TextBox2.Text = q1 And TextBox3.Text = q2 Then
+                If encontrado And TextBox2.Text = q1 And TextBox1.Text = q2 Then
                     tip = 1
                     per = 1
                    

@@ -334,7 +334,7 @@ Public Class telainicial
     End Sub
 
     Private Sub CadastrarDiretorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CadastrarDiretorToolStripMenuItem.Click
-
+        caddi.Show()
     End Sub
 
     Private Sub AtualizarDiretorToolStripMenuItem_Click(sender As Object, e As EventArgs)

@@ -1,0 +1,43 @@
+Imports MySql.Data.MySqlClient
+Public Class excluiratividade
+    Dim comando As New MySqlCommand
+    Dim conexao As New MySqlConnection
+    Dim dr As MySqlDataReader
+
+    Private Sub excluiratividade_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        conexao.ConnectionString = "Database=sistema_dalralio;Data Source=localhost;User Id=root;Password=YOUR_PASSWORD"
+        sql = "Select * from atividades where professor=@professor"
+        Try
+            conexao.Open()
+            comando.CommandText = sql
+            comando.Parameters.Clear()
+            comando.Parameters.AddWithValue("@professor", nome)
+            comando.Connection = conexao
+            dr = comando.ExecuteReader()
+            While dr.Read()
+                DataGridView1.Rows.Add(dr("codigo"), dr("classe"), dr("atividade"))
+            End While
+            conexao.Close()
+        Catch ex As MySqlException
+            MessageBox.Show(ex.Message)
+            conexao.Close()
+        End Try
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        sql = "Delete from atividades where codigo=@codigo"
+        Try
+            conexao.Open()
+            comando.CommandText = sql
+            comando.Parameters.Clear()
+            comando.Parameters.AddWithValue("@codigo", TextBox1.Text)
+            comando.Connection = conexao
+            comando.ExecuteNonQuery()
+            conexao.Close()
+            MsgBox("Atividade excluída.")
+        Catch ex As MySqlException
+            MessageBox.Show(ex.Message)
+            conexao.Close()
+        End Try
+    End Sub
+End Class
