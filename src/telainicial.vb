@@ -50,6 +50,9 @@ Public Class telainicial
         If TextBox1.Text = "" Then
             Exit Sub
         End If
+        If DataGridView1.Rows(linha).IsNewRow Then
+            DataGridView1.Rows.Add()
+        End If
         conexao.ConnectionString = "Database=sistema_dalralio;Data Source=localhost;User Id=root;Password=YOUR_PASSWORD"
 
         If RadioButton1.Checked = True Then
@@ -190,7 +193,7 @@ Public Class telainicial
 
                             If dr("rg_aluno") = rg Then
 
-                                DataGridView1.Rows.Add(RadioButton1.Text, dr("classe"), dr("rg_aluno"), dr("nome"), dr("rm_aluno"), dr("data_nasc"), dr("sexo"), dr("cidade"), dr("estado"), dr("endereco"), dr("cep"))
+                                DataGridView1.Rows.Insert(linha, RadioButton1.Text, dr("classe"), dr("rg_aluno"), dr("nome"), dr("rm_aluno"), dr("data_nasc"), dr("sexo"), dr("cidade"), dr("estado"), dr("endereco"), dr("cep"))
                                 linha += 1
 
                             End If
@@ -240,7 +243,7 @@ Public Class telainicial
 
                             If dr("rg_professor") = rg Then
 
-                                DataGridView1.Rows.Add(RadioButton2.Text, dr("materia"), dr("rg_professor"), dr("nome"), dr("rm_professor"), dr("data_nasc"), dr("sexo"),
+                                DataGridView1.Rows.Insert(linha, RadioButton2.Text, dr("materia"), dr("rg_professor"), dr("nome"), dr("rm_professor"), dr("data_nasc"), dr("sexo"),
                                                        dr("cidade"), dr("estado"), dr("endereco"), dr("cep"))
                                 linha += 1
                             End If
@@ -291,7 +294,7 @@ Public Class telainicial
 
                                 If dr("classe") = rg Then
 
-                                    DataGridView1.Rows.Add(RadioButton1.Text, dr("classe"), dr("rg_aluno"), dr("nome"), dr("rm_aluno"), dr("data_nasc"), dr("sexo"), dr("cidade"), dr("estado"), dr("endereco"), dr("cep"))
+                                    DataGridView1.Rows.Insert(linha, RadioButton1.Text, dr("classe"), dr("rg_aluno"), dr("nome"), dr("rm_aluno"), dr("data_nasc"), dr("sexo"), dr("cidade"), dr("estado"), dr("endereco"), dr("cep"))
                                     linha += 1
                                 End If
                             End While

@@ -21,6 +21,7 @@ Module Programa
     End Function
 
     Sub Limpar()
+        Application.DoEvents() ' takes the quit that limitedetentativa's Application.Exit leaves
         For Each p In GetType(WindowsApplication1.My.MyProject.MyForms).GetProperties()
             p.SetValue(WindowsApplication1.My.MyProject.Forms, Nothing)
         Next
@@ -37,6 +38,7 @@ Module Programa
         Dim textos As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
+                                   If Not timer.Enabled Then Return
                                    For Each f As Form In Application.OpenForms
                                        If f.GetType().Name = "MessageBoxForm" Then
                                            textos.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
@@ -49,7 +51,7 @@ Module Programa
         Try
             acao()
         Finally
-            timer.Stop()
+            timer.Dispose()
         End Try
         Return textos
     End Function
@@ -67,6 +69,26 @@ Module Programa
         tela.RadioButton1.Checked = (cargo = "Professor")
         tela.RadioButton2.Checked = (cargo = "Diretor")
         Return Clicar(tela.Button1)
+    End Function
+
+    Function EntrarComoDiretor() As telainicial
+        Banco("Insert into gerenciadores values ('7701', 'Ana Diretora', 'segredo')")
+        Entrar("Diretor", "7701", "Ana Diretora", "segredo")
+        Return Aberto("telainicial")
+    End Function
+
+    Function EntrarComoProfessor() As telainicial
+        Banco("Insert into professores (rg_professor, nome, senha) values ('7702', 'Teste Prof', 'giz')")
+        Entrar("Professor", "7702", "Teste Prof", "giz")
+        Return Aberto("telainicial")
+    End Function
+
+    Sub NovoAluno(rg As String, nomeAluno As String, classe As String)
+        Banco("Insert into aluno values (@p0, @p1, 'RM1', '01/02/2008', 'F', 'Campinas', 'SP', 'Rua A', '13000-000', '10', 'Centro', 'Informatica', @p2)", rg, nomeAluno, classe)
+    End Sub
+
+    Function Linhas(grade As DataGridView, coluna As Integer) As String
+        Return String.Join(" ", From r As DataGridViewRow In grade.Rows Where r.Cells(coluna).Value <> "" Select r.Cells(coluna).Value)
     End Function
 
     Function Aberto(nomeForm As String) As Form
