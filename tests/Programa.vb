@@ -91,6 +91,12 @@ Module Programa
         Return String.Join(" ", From r As DataGridViewRow In grade.Rows Where r.Cells(coluna).Value <> "" Select r.Cells(coluna).Value)
     End Function
 
+    Sub Preencher(tela As Form, ParamArray valores() As String)
+        For i = 1 To valores.Length
+            tela.Controls.Find("TextBox" & i, True)(0).Text = valores(i - 1)
+        Next
+    End Sub
+
     Function Aberto(nomeForm As String) As Form
         Return Application.OpenForms(nomeForm)
     End Function
