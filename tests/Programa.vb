@@ -88,7 +88,7 @@ Module Programa
     End Sub
 
     Function Linhas(grade As DataGridView, coluna As Integer) As String
-        Return String.Join(" ", From r As DataGridViewRow In grade.Rows Where r.Cells(coluna).Value <> "" Select r.Cells(coluna).Value)
+        Return String.Join(" ", From r As DataGridViewRow In grade.Rows Where CStr(r.Cells(coluna).Value) <> "" Select r.Cells(coluna).Value)
     End Function
 
     Sub Preencher(tela As Form, ParamArray valores() As String)
