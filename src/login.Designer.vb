@@ -296,7 +296,6 @@ Partial Class login
         Me.TextBox1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.TextBox1.Size = New System.Drawing.Size(206, 20)
         Me.TextBox1.TabIndex = 7
-        Me.TextBox1.Text = "6"
         '
         'login
         '

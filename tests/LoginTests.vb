@@ -19,9 +19,13 @@ Public Class LoginTests
 
     <Test> Public Sub DiretorEntraComOsMenusDeDiretor()
         Banco("Insert into gerenciadores values ('7701', 'Ana Diretora', 'segredo')")
-        Assert.That(Entrar("Diretor", "7701", "Ana Diretora", "segredo"), [Is].Empty)
+        Dim login = Forms.login
+        login.Show()
+        login.TextBox3.AppendText("7701") : login.TextBox2.AppendText("Ana Diretora") : login.TextBox1.AppendText("segredo")
+        login.RadioButton2.Checked = True
+        Assert.That(Clicar(login.Button1), [Is].Empty)
         Dim tela As telainicial = Aberto("telainicial")
-        Assert.That(tela.Visible And Not Forms.login.Visible And tip = 1)
+        Assert.That(tela.Visible And Not login.Visible And tip = 1)
         Assert.That(Menus(tela), [Is].EqualTo("Cadastrar diretor, Cadastrar professor, Cadastrar aluno, Alterar professor, " &
                                                "Alterar aluno, Alterar nota, Excluir aluno, Excluir Professor"))
     End Sub
