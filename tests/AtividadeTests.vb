@@ -5,7 +5,7 @@ Public Class AtividadeTests
     End Sub
 
     Private Function NovaAtividade(professor As String, texto As String) As String
-        Banco("Insert into atividades (classe, professor, atividade) values ('7A', @p0, @p1)", professor, texto)
+        Banco("Insert into atividades (classe, professor, atividade) values (@p0, @p1, @p2)", "7A", professor, texto)
         Return Banco("Select max(codigo) from atividades").ToString()
     End Function
 
@@ -18,7 +18,7 @@ Public Class AtividadeTests
         add.Close()
         tela.Button2.PerformClick()
         Assert.That(Aberto("addatividade").Visible)
-        Assert.That(Banco("Select concat_ws(',', classe, professor, atividade) from atividades where professor like 'Teste%'"), [Is].EqualTo("7A,Teste Prof,Ler o capitulo 2"))
+        Assert.That(Banco("Select concat_ws(',', classe, professor, atividade) from atividades where professor like @p0", "Teste%"), [Is].EqualTo("7A,Teste Prof,Ler o capitulo 2"))
     End Sub
 
     <Test> Public Sub AtualizarListaAsDoProfessorEGravaONovoTexto()
@@ -60,15 +60,15 @@ Public Class AtividadeTests
         nts.TextBox1.Text = "Historia"
         nts.DataGridView1.Rows(0).Cells(2).Value = "8,5"
         Assert.That(Clicar(nts.Button1), [Is].EqualTo({"Notas adicionadas."}))
-        Assert.That(Banco("Select group_concat(concat_ws(',', rg_aluno, materia, nota)) from notas where rg_aluno like '77%'"), [Is].EqualTo("7731,Historia,8,5"))
+        Assert.That(Banco("Select group_concat(concat_ws(',', rg_aluno, materia, nota)) from notas where rg_aluno like @p0", "77%"), [Is].EqualTo("7731,Historia,8,5"))
     End Sub
 
     <Test> Public Sub AlterarNota()
-        Banco("Insert into notas values ('7731', 'Historia', '5'), ('7731', 'Fisica', '6')")
+        Banco("Insert into notas values (@p0, @p1, @p2), (@p3, @p4, @p5)", "7731", "Historia", "5", "7731", "Fisica", "6")
         EntrarComoDiretor().AtualizarNotaToolStripMenuItem.PerformClick()
         Dim alt As alterarnota = Aberto("alterarnota")
         Preencher(alt, "7731", "Historia", "9")
         Assert.That(Clicar(alt.Button1), [Is].EqualTo({"Nota alterada."}))
-        Assert.That(Banco("Select group_concat(nota order by materia) from notas where rg_aluno='7731'"), [Is].EqualTo("6,9"))
+        Assert.That(Banco("Select group_concat(nota order by materia) from notas where rg_aluno=@p0", "7731"), [Is].EqualTo("6,9"))
     End Sub
 End Class

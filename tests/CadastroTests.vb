@@ -60,7 +60,7 @@ Public Class CadastroTests
 
     <Test> Public Sub AlterarPeloMenuGravaAlunoEProfessor()
         NovoAluno("7722", "Fabio", "8B")
-        Banco("Insert into professores (rg_professor, nome) values ('7721', 'Eva')")
+        Banco("Insert into professores (rg_professor, nome) values (@p0, @p1)", "7721", "Eva")
         Dim tela = EntrarComoDiretor()
         tela.AtualizarAlunoToolStripMenuItem.PerformClick()
         Dim alt As altaluno = Aberto("altaluno")
@@ -80,7 +80,7 @@ Public Class CadastroTests
 
     <Test> Public Sub ExcluirAlunoOuProfessorPeloRg()
         NovoAluno("7722", "Fabio", "8B")
-        Banco("Insert into professores (rg_professor, nome) values ('7721', 'Eva')")
+        Banco("Insert into professores (rg_professor, nome) values (@p0, @p1)", "7721", "Eva")
         Dim tela = EntrarComoDiretor()
         tela.ExcluirAlunoToolStripMenuItem.PerformClick()
         Dim exc As excaluno = Aberto("excaluno")
@@ -94,6 +94,6 @@ Public Class CadastroTests
         exc.TextBox1.Text = "7721"
         exc.RadioButton2.Checked = True
         Clicar(exc.Button1)
-        Assert.That(Banco("Select count(*) from aluno where rg_aluno='7722'") + Banco("Select count(*) from professores where rg_professor='7721'"), [Is].EqualTo(0))
+        Assert.That(Banco("Select count(*) from aluno where rg_aluno=@p0", "7722") + Banco("Select count(*) from professores where rg_professor=@p0", "7721"), [Is].EqualTo(0))
     End Sub
 End Class

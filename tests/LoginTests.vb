@@ -18,7 +18,7 @@ Public Class LoginTests
     End Function
 
     <Test> Public Sub DiretorEntraComOsMenusDeDiretor()
-        Banco("Insert into gerenciadores values ('7701', 'Ana Diretora', 'segredo')")
+        Banco("Insert into gerenciadores values (@p0, @p1, @p2)", "7701", "Ana Diretora", "segredo")
         Dim login = Forms.login
         login.Show()
         login.TextBox3.AppendText("7701") : login.TextBox2.AppendText("Ana Diretora") : login.TextBox1.AppendText("segredo")
@@ -31,7 +31,7 @@ Public Class LoginTests
     End Sub
 
     <Test> Public Sub ProfessorEntraComOsMenusDeProfessor()
-        Banco("Insert into professores (rg_professor, nome, senha) values ('7702', 'Teste Prof', 'giz')")
+        Banco("Insert into professores (rg_professor, nome, senha) values (@p0, @p1, @p2)", "7702", "Teste Prof", "giz")
         Assert.That(Entrar("Professor", "7702", "Teste Prof", "giz"), [Is].Empty)
         Dim tela As telainicial = Aberto("telainicial")
         Assert.That(tela.Visible And Not Forms.login.Visible And tip = 2 And nome = "Teste Prof")
@@ -40,7 +40,7 @@ Public Class LoginTests
     End Sub
 
     <Test> Public Sub SemCargoOuComDadosErradosNaoEntra()
-        Banco("Insert into gerenciadores values ('7701', 'Ana Diretora', 'segredo')")
+        Banco("Insert into gerenciadores values (@p0, @p1, @p2)", "7701", "Ana Diretora", "segredo")
         Assert.That(Entrar("", "7701", "Ana Diretora", "segredo"), [Is].EqualTo({"Escolha um tipo."}))
         Assert.That(Entrar("Diretor", "7701", "Ana Diretora", "errada"), [Is].EqualTo({"Login incorreto."}))
         Assert.That(Entrar("Professor", "7701", "Ana Diretora", "segredo"), [Is].EqualTo({"Login incorreto."}))
@@ -71,7 +71,7 @@ Public Class LoginTests
     End Sub
 
     <Test> Public Sub TelaInicialAbreOCadastroDeDiretor()
-        Banco("Insert into gerenciadores values ('7701', 'Ana Diretora', 'segredo')")
+        Banco("Insert into gerenciadores values (@p0, @p1, @p2)", "7701", "Ana Diretora", "segredo")
         Entrar("Diretor", "7701", "Ana Diretora", "segredo")
         Forms.telainicial.CadastrarDiretorToolStripMenuItem.PerformClick()
         Assert.That(Aberto("caddi").Visible)

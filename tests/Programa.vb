@@ -26,11 +26,11 @@ Module Programa
             p.SetValue(WindowsApplication1.My.MyProject.Forms, Nothing)
         Next
         tip = 0 : per = 0 : q4 = 0 : nome = Nothing
-        Banco("Delete from gerenciadores where rg_gerenciador like '77%'")
-        Banco("Delete from professores where rg_professor like '77%'")
-        Banco("Delete from aluno where rg_aluno like '77%'")
-        Banco("Delete from notas where rg_aluno like '77%'")
-        Banco("Delete from atividades where professor like 'Teste%'")
+        Banco("Delete from gerenciadores where rg_gerenciador like @p0", "77%")
+        Banco("Delete from professores where rg_professor like @p0", "77%")
+        Banco("Delete from aluno where rg_aluno like @p0", "77%")
+        Banco("Delete from notas where rg_aluno like @p0", "77%")
+        Banco("Delete from atividades where professor like @p0", "Teste%")
     End Sub
 
     ''' <summary>Runs the action and answers every message box it shows; returns their texts.</summary>
@@ -38,7 +38,6 @@ Module Programa
         Dim textos As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   If Not timer.Enabled Then Return
                                    For Each f As Form In Application.OpenForms
                                        If f.GetType().Name = "MessageBoxForm" Then
                                            textos.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
@@ -72,19 +71,20 @@ Module Programa
     End Function
 
     Function EntrarComoDiretor() As telainicial
-        Banco("Insert into gerenciadores values ('7701', 'Ana Diretora', 'segredo')")
+        Banco("Insert into gerenciadores values (@p0, @p1, @p2)", "7701", "Ana Diretora", "segredo")
         Entrar("Diretor", "7701", "Ana Diretora", "segredo")
         Return Aberto("telainicial")
     End Function
 
     Function EntrarComoProfessor() As telainicial
-        Banco("Insert into professores (rg_professor, nome, senha) values ('7702', 'Teste Prof', 'giz')")
+        Banco("Insert into professores (rg_professor, nome, senha) values (@p0, @p1, @p2)", "7702", "Teste Prof", "giz")
         Entrar("Professor", "7702", "Teste Prof", "giz")
         Return Aberto("telainicial")
     End Function
 
     Sub NovoAluno(rg As String, nomeAluno As String, classe As String)
-        Banco("Insert into aluno values (@p0, @p1, 'RM1', '01/02/2008', 'F', 'Campinas', 'SP', 'Rua A', '13000-000', '10', 'Centro', 'Informatica', @p2)", rg, nomeAluno, classe)
+        Banco("Insert into aluno values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12)",
+              rg, nomeAluno, "RM1", "01/02/2008", "F", "Campinas", "SP", "Rua A", "13000-000", "10", "Centro", "Informatica", classe)
     End Sub
 
     Function Linhas(grade As DataGridView, coluna As Integer) As String

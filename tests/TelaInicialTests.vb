@@ -4,7 +4,7 @@ Public Class TelaInicialTests
         Limpar()
         NovoAluno("7711", "Bia", "7A")
         NovoAluno("7713", "Caio", "7A")
-        Banco("Insert into professores values ('7712', 'Davi', 's', 'Rua B', 'Vila', '123', 'd@e.br', '03/04/1980', '3333', '13001-000', 'Historia', 'SP', 'M', 'RM9', '9999', 'Campinas')")
+        Banco("Insert into professores values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15)", "7712", "Davi", "s", "Rua B", "Vila", "123", "d@e.br", "03/04/1980", "3333", "13001-000", "Historia", "SP", "M", "RM9", "9999", "Campinas")
     End Sub
 
     <Test> Public Sub BuscaAoVivoMostraALinhaDoAlunoEDoProfessor()
@@ -50,7 +50,7 @@ Public Class TelaInicialTests
         tela.SairToolStripMenuItem.PerformClick()
         Assert.That(Aberto("telainicial"), [Is].Null)
         Assert.That(Forms.login.Visible And tip = 0 And per = 0 And q4 = 0)
-        Banco("Insert into professores (rg_professor, nome, senha) values ('7702', 'Teste Prof', 'giz')")
+        Banco("Insert into professores (rg_professor, nome, senha) values (@p0, @p1, @p2)", "7702", "Teste Prof", "giz")
         Assert.That(Entrar("Professor", "7702", "Teste Prof", "giz"), [Is].Empty)
         Assert.That(Aberto("telainicial").Visible And tip = 2)
     End Sub
