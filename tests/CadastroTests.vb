@@ -42,6 +42,15 @@ Public Class CadastroTests
         Assert.That(Linha(ColunasAluno, "aluno", "7722"), [Is].EqualTo(String.Join(",", Aluno)))
     End Sub
 
+    <Test> Public Sub ErroDoBancoApareceNumaMensagem()
+        EntrarComoProfessor().CadastrarAlunoToolStripMenuItem.PerformClick()
+        Dim cad As cadaluno = Aberto("cadaluno")
+        Preencher(cad, Aluno)
+        cad.TextBox1.Text = "77" & New String("9"c, 30)
+        Assert.That(Clicar(cad.Button1)(0), Does.StartWith("Data too long for column 'rg_aluno'"))
+        Assert.That(Banco("Select count(*) from aluno where rg_aluno like @p0", "77%"), [Is].EqualTo(0))
+    End Sub
+
     <Test> Public Sub DuploCliqueAbreAlunoEProfessorPreenchidos()
         Banco("Insert into aluno (" & ColunasAluno & ") values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12)", Aluno)
         Banco("Insert into professores (" & ColunasProfessor & ") values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15)", Professor)
