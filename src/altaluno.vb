@@ -1,35 +1,7 @@
-Imports MySql.Data.MySqlClient
 Public Class altaluno
-    Dim comando As New MySqlCommand
-    Dim conexao As New MySqlConnection
 
-    Protected Overrides Sub Button1_Click(sender As Object, e As EventArgs)
-        conexao.ConnectionString = "Database=sistema_dalralio;Data Source=localhost;User Id=root;Password=YOUR_PASSWORD"
-        sql = "Update aluno set nome=@nome, endereco=@endereco, numero=@numero, bairro=@bairro, cidade=@cidade, estado=@estado, data_nasc=@data_nasc, sexo=@sexo, cep=@cep, classe=@classe, curso=@curso, rm_aluno=@rm_aluno where rg_aluno=@rg_aluno"
-        Try
-            conexao.Open()
-            comando.CommandText = sql
-            comando.Parameters.Clear()
-            comando.Parameters.AddWithValue("@rg_aluno", TextBox1.Text)
-            comando.Parameters.AddWithValue("@nome", TextBox2.Text)
-            comando.Parameters.AddWithValue("@endereco", TextBox3.Text)
-            comando.Parameters.AddWithValue("@numero", TextBox4.Text)
-            comando.Parameters.AddWithValue("@bairro", TextBox5.Text)
-            comando.Parameters.AddWithValue("@cidade", TextBox6.Text)
-            comando.Parameters.AddWithValue("@estado", TextBox7.Text)
-            comando.Parameters.AddWithValue("@data_nasc", TextBox8.Text)
-            comando.Parameters.AddWithValue("@sexo", TextBox9.Text)
-            comando.Parameters.AddWithValue("@cep", TextBox10.Text)
-            comando.Parameters.AddWithValue("@classe", TextBox11.Text)
-            comando.Parameters.AddWithValue("@curso", TextBox12.Text)
-            comando.Parameters.AddWithValue("@rm_aluno", TextBox13.Text)
-            comando.Connection = conexao
-            comando.ExecuteNonQuery()
-            conexao.Close()
-            MsgBox("Aluno alterado.")
-        Catch ex As MySqlException
-            MessageBox.Show(ex.Message)
-            conexao.Close()
-        End Try
+    Private Sub altaluno_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        comandoSql = "Update aluno set nome=@nome, endereco=@endereco, numero=@numero, bairro=@bairro, cidade=@cidade, estado=@estado, data_nasc=@data_nasc, sexo=@sexo, cep=@cep, classe=@classe, curso=@curso, rm_aluno=@rm_aluno where rg_aluno=@rg_aluno"
+        mensagem = "Aluno alterado."
     End Sub
 End Class

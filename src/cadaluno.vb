@@ -2,10 +2,12 @@ Imports MySql.Data.MySqlClient
 Public Class cadaluno
     Dim comando As New MySqlCommand
     Dim conexao As New MySqlConnection
+    Protected comandoSql As String = "Insert into aluno (rg_aluno, nome, endereco, numero, bairro, cidade, estado, data_nasc, sexo, cep, classe, curso, rm_aluno) values (@rg_aluno, @nome, @endereco, @numero, @bairro, @cidade, @estado, @data_nasc, @sexo, @cep, @classe, @curso, @rm_aluno)"
+    Protected mensagem As String = "Aluno cadastrado."
 
-    Protected Overridable Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         conexao.ConnectionString = "Database=sistema_dalralio;Data Source=localhost;User Id=root;Password=YOUR_PASSWORD"
-        sql = "Insert into aluno (rg_aluno, nome, endereco, numero, bairro, cidade, estado, data_nasc, sexo, cep, classe, curso, rm_aluno) values (@rg_aluno, @nome, @endereco, @numero, @bairro, @cidade, @estado, @data_nasc, @sexo, @cep, @classe, @curso, @rm_aluno)"
+        sql = comandoSql
         Try
             conexao.Open()
             comando.CommandText = sql
@@ -26,7 +28,7 @@ Public Class cadaluno
             comando.Connection = conexao
             comando.ExecuteNonQuery()
             conexao.Close()
-            MsgBox("Aluno cadastrado.")
+            MsgBox(mensagem)
         Catch ex As MySqlException
             MessageBox.Show(ex.Message)
             conexao.Close()

@@ -2,10 +2,12 @@ Imports MySql.Data.MySqlClient
 Public Class cadprof
     Dim comando As New MySqlCommand
     Dim conexao As New MySqlConnection
+    Protected comandoSql As String = "Insert into professores (rg_professor, nome, senha, endereco, bairro, cpf, e_mail, data_nasc, tel_residencial, cep, materia, estado, sexo, rm_professor, tel_celular, cidade) values (@rg_professor, @nome, @senha, @endereco, @bairro, @cpf, @e_mail, @data_nasc, @tel_residencial, @cep, @materia, @estado, @sexo, @rm_professor, @tel_celular, @cidade)"
+    Protected mensagem As String = "Professor cadastrado."
 
-    Protected Overridable Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         conexao.ConnectionString = "Database=sistema_dalralio;Data Source=localhost;User Id=root;Password=YOUR_PASSWORD"
-        sql = "Insert into professores (rg_professor, nome, senha, endereco, bairro, cpf, e_mail, data_nasc, tel_residencial, cep, materia, estado, sexo, rm_professor, tel_celular, cidade) values (@rg_professor, @nome, @senha, @endereco, @bairro, @cpf, @e_mail, @data_nasc, @tel_residencial, @cep, @materia, @estado, @sexo, @rm_professor, @tel_celular, @cidade)"
+        sql = comandoSql
         Try
             conexao.Open()
             comando.CommandText = sql
@@ -29,7 +31,7 @@ Public Class cadprof
             comando.Connection = conexao
             comando.ExecuteNonQuery()
             conexao.Close()
-            MsgBox("Professor cadastrado.")
+            MsgBox(mensagem)
         Catch ex As MySqlException
             MessageBox.Show(ex.Message)
             conexao.Close()
