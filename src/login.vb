@@ -45,11 +45,13 @@ Public Class login
                     Catch ex As MySqlException
                         MessageBox.Show(ex.Message())
                         conexao.Close()
+                        Exit Sub
                     End Try
 
                 Catch ex As MySqlException
                     MessageBox.Show(ex.Message())
                     conexao.Close()
+                    Exit Sub
                 End Try
 
                 If encontrado And TextBox2.Text = q1 And TextBox1.Text = q2 Then
@@ -95,11 +97,13 @@ Public Class login
                     Catch ex As MySqlException
                         MessageBox.Show(ex.Message())
                         conexao.Close()
+                        Exit Sub
                     End Try
 
                 Catch ex As MySqlException
                     MessageBox.Show(ex.Message())
                     conexao.Close()
+                    Exit Sub
                 End Try
                 If encontrado And TextBox2.Text = q1 And TextBox1.Text = q2 Then
                     tip = 1

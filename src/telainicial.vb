@@ -378,7 +378,7 @@ Public Class telainicial
                         Try
                             comando.CommandText = sql
                             comando.Parameters.Clear()
-                            comando.Parameters.AddWithValue("@rg", TextBox1.Text)
+                            comando.Parameters.AddWithValue("@rg", coluna)
                             comando.Connection = conexao
                             adaptador.SelectCommand = comando
                             adaptador.Fill(tabela)
@@ -387,7 +387,7 @@ Public Class telainicial
                             If dr.HasRows Then
                                 While dr.Read()
 
-                                    If dr("rg_aluno") = TextBox1.Text Then
+                                    If dr("rg_aluno") = coluna Then
                                         altaluno.TextBox4.Text = dr("numero")
                                         altaluno.TextBox5.Text = dr("bairro")
                                         altaluno.TextBox12.Text = dr("curso")
@@ -438,7 +438,7 @@ Public Class telainicial
                         Try
                             comando.CommandText = sql
                             comando.Parameters.Clear()
-                            comando.Parameters.AddWithValue("@rg", TextBox1.Text)
+                            comando.Parameters.AddWithValue("@rg", coluna)
                             comando.Connection = conexao
                             adaptador.SelectCommand = comando
                             adaptador.Fill(tabela)
@@ -447,7 +447,7 @@ Public Class telainicial
                             If dr.HasRows Then
                                 While dr.Read()
 
-                                    If dr("rg_professor") = TextBox1.Text Then
+                                    If dr("rg_professor") = coluna Then
                                         altprof.TextBox1.Text = dr("rg_professor")
                                         altprof.TextBox2.Text = dr("nome")
                                         altprof.TextBox3.Text = dr("senha")

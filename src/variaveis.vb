@@ -10,6 +10,6 @@ Module variaveis
     Public tip As Integer
     Public per As Integer
     Public q4 As Integer
-    Public coluna As Integer
+    Public coluna As String
     Public nomecolu As Integer
 End Module

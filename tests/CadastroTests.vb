@@ -1,6 +1,6 @@
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class CadastroTests
-    ReadOnly Professor As String() = {"7721", "Eva", "lousa", "Rua C", "Jardim", "456", "e@f.br", "05/06/1985", "4444", "13002-000", "Fisica", "MG", "F", "RM7", "8888", "Limeira"}
+    ReadOnly Professor As String() = {"7721X", "Eva", "lousa", "Rua C", "Jardim", "456", "e@f.br", "05/06/1985", "4444", "13002-000", "Fisica", "MG", "F", "RM7", "8888", "Limeira"}
     Const ColunasProfessor = "rg_professor, nome, senha, endereco, bairro, cpf, e_mail, data_nasc, tel_residencial, cep, materia, estado, sexo, rm_professor, tel_celular, cidade"
     ReadOnly Aluno As String() = {"7722", "Fabio", "Rua D", "22", "Vila Nova", "Sumare", "SP", "07/08/2009", "M", "13003-000", "8B", "Quimica", "RM5"}
     Const ColunasAluno = "rg_aluno, nome, endereco, numero, bairro, cidade, estado, data_nasc, sexo, cep, classe, curso, rm_aluno"
@@ -28,9 +28,9 @@ Public Class CadastroTests
         Dim cad As cadprof = Aberto("cadprof")
         Preencher(cad, Professor)
         Assert.That(Clicar(cad.Button1), [Is].EqualTo({"Professor cadastrado."}))
-        Assert.That(Linha(ColunasProfessor, "professores", "7721"), [Is].EqualTo(String.Join(",", Professor)))
+        Assert.That(Linha(ColunasProfessor, "professores", "7721X"), [Is].EqualTo(String.Join(",", Professor)))
         tela.SairToolStripMenuItem.PerformClick()
-        Assert.That(Entrar("Professor", "7721", "Eva", "lousa"), [Is].Empty)
+        Assert.That(Entrar("Professor", "7721X", "Eva", "lousa"), [Is].Empty)
         Assert.That(tip, [Is].EqualTo(2))
     End Sub
 
@@ -57,11 +57,14 @@ Public Class CadastroTests
         Dim tela = EntrarComoDiretor()
         tela.RadioButton1.Checked = True
         tela.TextBox1.Text = "7722"
+        tela.Button1.PerformClick()
         Assert.That(Mensagens(Sub() DuploClique(tela), DialogResult.Yes), [Is].EqualTo({"Deseja alterar aluno?"}))
         Dim alt As altaluno = Aberto("altaluno")
         Assert.That(Caixas(alt, 13), [Is].EqualTo(Aluno))
+        tela.Button3.PerformClick()
         tela.RadioButton2.Checked = True
-        tela.TextBox1.Text = "7721"
+        tela.TextBox1.Text = "7721X"
+        tela.Button1.PerformClick()
         Assert.That(Mensagens(Sub() DuploClique(tela), DialogResult.Yes), [Is].EqualTo({"Deseja alterar professor?"}))
         Dim altp As altprof = Aberto("altprof")
         Assert.That(Caixas(altp, 16), [Is].EqualTo(Professor))
@@ -69,7 +72,7 @@ Public Class CadastroTests
 
     <Test> Public Sub AlterarPeloMenuGravaAlunoEProfessor()
         NovoAluno("7722", "Fabio", "8B")
-        Banco("Insert into professores (rg_professor, nome) values (@p0, @p1)", "7721", "Eva")
+        Banco("Insert into professores (rg_professor, nome) values (@p0, @p1)", "7721X", "Eva")
         Dim tela = EntrarComoDiretor()
         tela.AtualizarAlunoToolStripMenuItem.PerformClick()
         Dim alt As altaluno = Aberto("altaluno")
@@ -84,7 +87,7 @@ Public Class CadastroTests
         Dim altp As altprof = Aberto("altprof")
         Preencher(altp, Professor)
         Assert.That(Clicar(altp.Button1), [Is].EqualTo({"Professor alterado."}))
-        Assert.That(Linha(ColunasProfessor, "professores", "7721"), [Is].EqualTo(String.Join(",", Professor)))
+        Assert.That(Linha(ColunasProfessor, "professores", "7721X"), [Is].EqualTo(String.Join(",", Professor)))
     End Sub
 
     <Test> Public Sub ExcluirAlunoOuProfessorPeloRg()
