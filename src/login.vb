@@ -35,9 +35,9 @@ Public Class login
                                 If dr.Item("rg_professor") = TextBox3.Text Then
                                     encontrado = True
 
-                                    q1 = CType(dr.Item("nome"), String)
-                                    q2 = CType(dr.Item("senha"), String)
-                                    nome = q1
+                                    nomecadastrado = CType(dr.Item("nome"), String)
+                                    senhacadastrada = CType(dr.Item("senha"), String)
+                                    nome = nomecadastrado
                                 End If
                             Loop
                         End If
@@ -54,17 +54,17 @@ Public Class login
                     Exit Sub
                 End Try
 
-                If encontrado And TextBox2.Text = q1 And TextBox1.Text = q2 Then
+                If encontrado And TextBox2.Text = nomecadastrado And TextBox1.Text = senhacadastrada Then
                     tip = 2
                     per = 1
              
-                    q4 = 0
+                    tentativas = 0
                     telainicial.Show()
 
                     Me.Hide()
                 Else
                     MsgBox("Login incorreto.")
-                    q4 = q4 + 1
+                    tentativas = tentativas + 1
                 End If
 
             End If 'FIM PROFESSOR //////////////////////////////////////////
@@ -87,8 +87,8 @@ Public Class login
                                     encontrado = True
 
 
-                                    q1 = CType(dr.Item("nome"), String)
-                                    q2 = CType(dr.Item("senha"), String)
+                                    nomecadastrado = CType(dr.Item("nome"), String)
+                                    senhacadastrada = CType(dr.Item("senha"), String)
 
                                 End If
                             Loop
@@ -105,22 +105,22 @@ Public Class login
                     conexao.Close()
                     Exit Sub
                 End Try
-                If encontrado And TextBox2.Text = q1 And TextBox1.Text = q2 Then
+                If encontrado And TextBox2.Text = nomecadastrado And TextBox1.Text = senhacadastrada Then
                     tip = 1
                     per = 1
                    
-                    q4 = 0
+                    tentativas = 0
                     telainicial.Show()
 
                     Me.Hide()
                 Else
                     MsgBox("Login incorreto.")
-                    q4 = q4 + 1
+                    tentativas = tentativas + 1
                 End If
 
             End If
 
-            If q4 = 3 Then
+            If tentativas = 3 Then
                 limitedetentativa.Show()
                 Me.Hide()
             End If
@@ -130,7 +130,7 @@ Public Class login
     End Sub
 
     Private Sub login_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        q4 = 0
+        tentativas = 0
     End Sub
   
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

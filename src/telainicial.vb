@@ -552,7 +552,7 @@ Public Class telainicial
     Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SairToolStripMenuItem.Click
         tip = 0
         per = 0
-        q4 = 0
+        tentativas = 0
         Me.Close()
         login.Show()
     End Sub

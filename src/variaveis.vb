@@ -4,12 +4,12 @@
 Module variaveis
     Public sql As String
     Public sql2 As String
-    Public q1 As String
-    Public q2 As String
+    Public nomecadastrado As String
+    Public senhacadastrada As String
     Public nome As String
     Public tip As Integer
     Public per As Integer
-    Public q4 As Integer
+    Public tentativas As Integer
     Public coluna As String
     Public nomecolu As Integer
 End Module

@@ -25,7 +25,7 @@ Module Programa
         For Each p In GetType(WindowsApplication1.My.MyProject.MyForms).GetProperties()
             p.SetValue(WindowsApplication1.My.MyProject.Forms, Nothing)
         Next
-        tip = 0 : per = 0 : q4 = 0 : nome = Nothing
+        tip = 0 : per = 0 : tentativas = 0 : nome = Nothing
         Banco("Delete from gerenciadores where rg_gerenciador like @p0", "77%")
         Banco("Delete from professores where rg_professor like @p0", "77%")
         Banco("Delete from aluno where rg_aluno like @p0", "77%")

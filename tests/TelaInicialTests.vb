@@ -49,7 +49,7 @@ Public Class TelaInicialTests
         Dim tela = EntrarComoDiretor()
         tela.SairToolStripMenuItem.PerformClick()
         Assert.That(Aberto("telainicial"), [Is].Null)
-        Assert.That(Forms.login.Visible And tip = 0 And per = 0 And q4 = 0)
+        Assert.That(Forms.login.Visible And tip = 0 And per = 0 And tentativas = 0)
         Banco("Insert into professores (rg_professor, nome, senha) values (@p0, @p1, @p2)", "7702", "Teste Prof", "giz")
         Assert.That(Entrar("Professor", "7702", "Teste Prof", "giz"), [Is].Empty)
         Assert.That(Aberto("telainicial").Visible And tip = 2)
