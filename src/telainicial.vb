@@ -368,7 +368,7 @@ Public Class telainicial
                                     MessageBoxIcon.Hand) = DialogResult.Yes Then
 
 
-                coluna = DataGridView1.CurrentRow.Cells(2).Value
+                rgselecionado = DataGridView1.CurrentRow.Cells(2).Value
 
                 If RadioButton1.Checked = True Then
 
@@ -378,7 +378,7 @@ Public Class telainicial
                         Try
                             comando.CommandText = sql
                             comando.Parameters.Clear()
-                            comando.Parameters.AddWithValue("@rg", coluna)
+                            comando.Parameters.AddWithValue("@rg", rgselecionado)
                             comando.Connection = conexao
                             adaptador.SelectCommand = comando
                             adaptador.Fill(tabela)
@@ -387,7 +387,7 @@ Public Class telainicial
                             If dr.HasRows Then
                                 While dr.Read()
 
-                                    If dr("rg_aluno") = coluna Then
+                                    If dr("rg_aluno") = rgselecionado Then
                                         altaluno.TextBox4.Text = dr("numero")
                                         altaluno.TextBox5.Text = dr("bairro")
                                         altaluno.TextBox12.Text = dr("curso")
@@ -426,7 +426,7 @@ Public Class telainicial
                                    MessageBoxIcon.Hand) = DialogResult.Yes Then
 
 
-                coluna = DataGridView1.CurrentRow.Cells(2).Value
+                rgselecionado = DataGridView1.CurrentRow.Cells(2).Value
 
                 conexao.ConnectionString = "Database=sistema_dalralio;Data Source=localhost;User Id=root;Password=YOUR_PASSWORD"
                 If RadioButton2.Checked = True Then
@@ -438,7 +438,7 @@ Public Class telainicial
                         Try
                             comando.CommandText = sql
                             comando.Parameters.Clear()
-                            comando.Parameters.AddWithValue("@rg", coluna)
+                            comando.Parameters.AddWithValue("@rg", rgselecionado)
                             comando.Connection = conexao
                             adaptador.SelectCommand = comando
                             adaptador.Fill(tabela)
@@ -447,7 +447,7 @@ Public Class telainicial
                             If dr.HasRows Then
                                 While dr.Read()
 
-                                    If dr("rg_professor") = coluna Then
+                                    If dr("rg_professor") = rgselecionado Then
                                         altprof.TextBox1.Text = dr("rg_professor")
                                         altprof.TextBox2.Text = dr("nome")
                                         altprof.TextBox3.Text = dr("senha")

@@ -10,6 +10,6 @@ Module variaveis
     Public tip As Integer
     Public per As Integer
     Public tentativas As Integer
-    Public coluna As String
+    Public rgselecionado As String
     Public nomecolu As Integer
 End Module
