@@ -35,8 +35,8 @@ Public Class login
                                 If dr.Item("rg_professor") = TextBox3.Text Then
                                     encontrado = True
 
-                                    nomecadastrado = CType(dr.Item("nome"), String)
-                                    senhacadastrada = CType(dr.Item("senha"), String)
+                                    nomecadastrado = dr.Item("nome")
+                                    senhacadastrada = dr.Item("senha")
                                     nome = nomecadastrado
                                 End If
                             Loop
@@ -87,8 +87,8 @@ Public Class login
                                     encontrado = True
 
 
-                                    nomecadastrado = CType(dr.Item("nome"), String)
-                                    senhacadastrada = CType(dr.Item("senha"), String)
+                                    nomecadastrado = dr.Item("nome")
+                                    senhacadastrada = dr.Item("senha")
 
                                 End If
                             Loop
